@@ -97,12 +97,13 @@ Public Class connectDB
 #Region "Conexión establecida"
 
                 mode = 1
+                FtpHelper.login_enabled = True
                 Dim instancia_server As Stream = Nothing
 
                 '__________________Obtenemos los datos de la cuenta__________________________
                 Try
 
-                    instancia_server = WebRequest.Create("http://accounts.example/app/accounts/" & My.Settings.ftp_usr & ".txt").GetResponse.GetResponseStream
+                    instancia_server = WebRequest.Create("http://accounts.example/GPM/accounts/" & My.Settings.ftp_usr & ".txt").GetResponse.GetResponseStream
                     Dim information_found_in_server As String = New StreamReader(instancia_server).ReadToEnd
 
                     ' A missing profile can come back as a normal page, so it is detected by its

@@ -1,0 +1,136 @@
+Imports System.IO
+
+Public Class PerfilTests
+    Private Shared ReadOnly Cuenta As String = Path.Combine(Cuentas, "communityuser.txt")
+
+    Private Shared Function Ajustes() As CyveMex.ajustes
+        Config.ftp_usr = "communityuser"
+        Config.btn_sel1 = "Paisajes"
+        Config.stat_ordenada = 7
+        Dim formulario = Formas.ajustes
+        formulario.Show()
+        formulario.TabControl1.SelectedTab = formulario.TabPageONLINE
+        Return formulario
+    End Function
+
+    <Fact>
+    Public Sub IniciarSesionSinPerfilLoCreaYLoSincroniza()
+        Ejecutar(
+            Sub()
+                CyveMex.FtpHelper.login_enabled = True
+                Dim formulario = Ajustes()
+                Responder("perfil_create", "Crear nueva cuenta ahora")
+                Responder("perfil_new", "Crear cuenta", "ana")
+                Dim bienvenida = Responder("CyveMex Online", "OK")
+                Responder("perfil_sync", "Sincronizar")
+                Pulsar(formulario.Button18)
+                Esperar(Function() Not formulario.BackgroundWorker1.IsBusy, 60)
+                Assert.Contains("Bienvenido a CyveMex Online, ana", bienvenida.Mensaje)
+                Assert.Equal("ana#/#Paisajes#/##/##/##/##/##/##/##/#True#/#True#/#False#/#True#/#False#/#False#/#False#/#7", File.ReadAllText(Cuenta))
+                Assert.Equal("ana", Config.username)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub IniciarSesionConPerfilLoSincroniza()
+        Ejecutar(
+            Sub()
+                File.WriteAllText(Cuenta, "ana#/#Retratos#/#Mar#/##/##/##/##/##/##/#False#/#False#/#False#/#False#/#False#/#False#/#False#/#12")
+                CyveMex.FtpHelper.login_enabled = True
+                Dim formulario = Ajustes()
+                Responder("perfil_sync", "Sincronizar")
+                ' Then Application.Restart, which can't restart the test runner and says so.
+                Responder("CyveMex", "OK")
+                Pulsar(formulario.Button18)
+                Esperar(Function() Not formulario.BackgroundWorker1.IsBusy)
+                Assert.Equal(12, Config.stat_ordenada)
+                Assert.Equal("ana", Config.username)
+                Assert.Equal("Retratos", Config.btn_sel1)
+                Assert.Equal("Mar", Config.btn_sel2)
+                Assert.False(Config.ntf_enable)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AceptarActualizaElPerfilDelUsuario()
+        Ejecutar(
+            Sub()
+                File.WriteAllText(Cuenta, "perfil anterior")
+                Config.username = "ana"
+                Pulsar(Ajustes().Button13)
+                Assert.Equal("ana#/#Paisajes#/##/##/##/##/##/##/##/#True#/#True#/#False#/#True#/#False#/#False#/#False#/#7", File.ReadAllText(Cuenta))
+                Assert.NotNull(Visible(Of CyveMex.MainMenu)())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EliminarCuentaBorraElPerfilYGuardaLoLocal()
+        Ejecutar(
+            Sub()
+                File.WriteAllText(Cuenta, "ana#/#Paisajes")
+                Config.username = "ana"
+                Dim formulario = Ajustes()
+                Responder("Atención - ¿Estas seguro?", "Yes")
+                Responder("Atención - ¿Estas seguro?", "Yes")
+                Try
+                    Pulsar(formulario.Button21)
+                Catch ex As NotSupportedException
+                    ' Application.Restart, which can't restart the test runner.
+                End Try
+                Assert.False(File.Exists(Cuenta))
+                Assert.Equal("", Config.username)
+                Assert.Equal("Paisajes", Config.btn_sel1)
+                Assert.Equal(7, Config.stat_ordenada)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SincronizarSinPerfilEnElServidorAvisaYNoCambiaNada()
+        Ejecutar(
+            Sub()
+                Config.ftp_usr = "communityuser"
+                Config.btn_sel1 = "Paisajes"
+                Dim sincronizar = Formas.perfil_sync
+                sincronizar.Show()
+                Dim fallo = Responder("Error catastrofico", "OK")
+                Pulsar(sincronizar.Button1)
+                Assert.Contains("404", fallo.Mensaje)
+                Assert.Equal("", Config.username)
+                Assert.Equal("Paisajes", Config.btn_sel1)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UnPerfilLeidoQueNoCoincideNoIniciaSesion()
+        Ejecutar(
+            Sub()
+                File.WriteAllText(Cuenta, "perfil anterior")
+                Config.ftp_usr = "communityuser"
+                Dim nuevo = Formas.perfil_new
+                nuevo.Show()
+                nuevo.TextBox1.Text = "ana"
+                Dim fallo = Responder("Error catastrofico", "OK")
+                Pulsar(nuevo.Button1)
+                Esperar(Function() Not nuevo.Visible)
+                Assert.Contains("no concuerda", fallo.Mensaje)
+                Assert.Equal("", Config.username)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CrearPerfilPideUnNombreYRecuerdaNoPreguntar()
+        Ejecutar(
+            Sub()
+                Dim crear = Formas.perfil_create
+                crear.Show()
+                crear.CheckBox1.Checked = True
+                Assert.True(Config.no_ask_account)
+                Dim nuevo = Formas.perfil_new
+                nuevo.Show()
+                Dim aviso = Responder("Advertencia", "OK")
+                Pulsar(nuevo.Button1)
+                Assert.Equal("Debes introducir un nombre.", aviso.Mensaje)
+                Assert.True(nuevo.TextBox1.Visible)
+            End Sub)
+    End Sub
+End Class
