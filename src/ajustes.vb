@@ -231,7 +231,7 @@ Public Class ajustes
         Select Case e.KeyCode
             'Modo desarrollador (uso unicamente por programadores)
             Case Keys.E 'Presionar E si se quieren cambiar valores.
-                If TabControl1.SelectedIndex = 3 Then
+                If TabControl1.SelectedIndex = 4 Then
                     If e.Control = True Then
                         If e.Shift = True Then
                             If Label8.BorderStyle = BorderStyle.FixedSingle Then

@@ -81,8 +81,8 @@ Public Class ConexionTests
                 Config.ftp_pass = "incorrecta"
                 Dim conexion = Formas.connectDB
                 conexion.Show()
-                Esperar(Function() conexion.PictureBox2.Visible)
-                Assert.StartsWith("Error al conectar a base de datos", conexion.Label1.Text)
+                Esperar(Function() conexion.Label1.Text.StartsWith("Error al conectar a base de datos"))
+                Assert.True(conexion.PictureBox2.Visible)
                 Assert.Contains("530", conexion.Label1.Text)
                 Assert.False(CyveMex.FtpHelper.login_enabled)
                 Assert.Null(Visible(Of CyveMex.organizador)())

@@ -43,11 +43,19 @@ Module UI
                          End Try
                          hecho.Set()
                      End Sub)
-        hecho.Wait()
+        If Not hecho.Wait(TimeSpan.FromSeconds(120)) Then
+            ' A dialog that nobody answers holds the UI thread: close every window to free it.
+            CerrarTodo()
+            hecho.Wait(TimeSpan.FromSeconds(30))
+            Throw New TimeoutException("La prueba se quedó esperando en una ventana.")
+        End If
         If fallo IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(fallo).Throw()
     End Sub
 
     Sub New()
+        ' The program leaves its HTTP responses open and counts on a restart; one test run goes through
+        ' more of its requests to one host than the default limit of two connections lets through.
+        Net.ServicePointManager.DefaultConnectionLimit = 100
         Dim ui As New Thread(Sub()
                                  For Each trabajo In trabajos.GetConsumingEnumerable()
                                      trabajo()
@@ -62,10 +70,12 @@ Module UI
         SyncLock atendidas
             atendidas.Clear()
         End SyncLock
-        For Each f In Abiertas()
-            If Not f.InvokeRequired Then f.Dispose()
+        CerrarTodo()
+        ' Every setting back to the value a first start gives it (ApplicationSettingsBase.Reset under
+        ' Mono keeps what user.config holds when it is the first thing a process does with them).
+        For Each propiedad As Configuration.SettingsProperty In Config.Properties
+            Config(propiedad.Name) = New Configuration.SettingsPropertyValue(propiedad).PropertyValue
         Next
-        Config.Reset()
         ' No update check in the background, and no start-up shortcut, unless a test asks for them.
         Config.autoupdate = False
         Config.pgrm_srv = False
@@ -82,6 +92,17 @@ Module UI
         If Directory.Exists(Cuentas) Then Directory.Delete(Cuentas, True)
         Directory.CreateDirectory(Cuentas)
         Version(GetType(CyveMex.ajustes).Assembly.GetName().Version.ToString)
+    End Sub
+
+    ' Disposes the forms of this thread and closes those that other threads show.
+    Private Sub CerrarTodo()
+        For Each f In Abiertas()
+            If Not f.InvokeRequired Then
+                f.Dispose()
+            ElseIf f.IsHandleCreated Then
+                f.BeginInvoke(New MethodInvoker(AddressOf f.Close))
+            End If
+        Next
     End Sub
 
     ' Writes the newest version that the update check reads.
