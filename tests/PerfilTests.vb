@@ -52,6 +52,20 @@ Public Class PerfilTests
     End Sub
 
     <Fact>
+    Public Sub CerrarSesionOlvidaAlUsuario()
+        Ejecutar(
+            Sub()
+                Config.username = "ana"
+                Dim formulario = Ajustes()
+                Assert.Equal("CONECTADO", formulario.Label26.Text)
+                Pulsar(formulario.Button18)
+                Assert.Equal("", Config.username)
+                Assert.Equal("DESCONECTADO", formulario.Label26.Text)
+                Assert.Equal("Iniciar sesión", formulario.Button18.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AceptarActualizaElPerfilDelUsuario()
         Ejecutar(
             Sub()
