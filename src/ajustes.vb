@@ -380,6 +380,7 @@ Public Class ajustes
             Dim readStream As IO.StreamReader = New IO.StreamReader(stream)
             ' Read the content.
             Dim responseFromServer As String = readStream.ReadToEnd
+            stream.Close()
             If responseFromServer.Contains("Page Not Found - error 404") = True Then
                 perfil_create.ShowDialog()
                 My.Settings.Save()

@@ -105,6 +105,7 @@ Public Class connectDB
 
                     instancia_server = WebRequest.Create("http://accounts.example/GPM/accounts/" & My.Settings.ftp_usr & ".txt").GetResponse.GetResponseStream
                     Dim information_found_in_server As String = New StreamReader(instancia_server).ReadToEnd
+                    instancia_server.Close()
 
                     ' A missing profile can come back as a normal page, so it is detected by its
                     ' text.

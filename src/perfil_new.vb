@@ -43,6 +43,7 @@ Estado: Componiendo perfíl local ..."
             stream = response.GetResponseStream()
             Dim sr As StreamReader = New StreamReader(stream)
             Dim data As String = sr.ReadToEnd()
+            stream.Close()
             If data.Contains("Page Not Found - error 404") Then
                 MsgBox("A ocurrido un error fatal:
 

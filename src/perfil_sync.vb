@@ -13,6 +13,7 @@ Public Class perfil_sync
             Dim sync_download As Stream = sync_ftp.GetResponse().GetResponseStream()
             Dim sync_file_str As New StreamReader(sync_download)
             Dim sync_data = Split(sync_file_str.ReadToEnd, "#/#")
+            sync_download.Close()
             My.Settings.username = sync_data(0)
             My.Settings.btn_sel1 = sync_data(1)
             My.Settings.btn_sel2 = sync_data(2)

@@ -1,6 +1,9 @@
 Imports System.IO
 
 Public Class ConexionTests
+    ' A CyveMex Online profile of the community login: 17 fields, the first the user name.
+    Private Const Perfil As String = "ana#/#Paisajes#/##/##/##/##/##/##/##/#True#/#True#/#False#/#True#/#False#/#False#/#True#/#3"
+
     Private Shared Sub Comunidad()
         Config.ftp_usr = "communityuser"
         Config.ftp_pass = "<COMMUNITY_PASSWORD>"
@@ -102,13 +105,31 @@ Public Class ConexionTests
                 Assert.True(crear.Respondido)
                 Formas.organizador.Close()
                 ' Present: its fields are kept and perfil_sync offers them.
-                File.WriteAllText(Path.Combine(Cuentas, "communityuser.txt"), "ana#/#Paisajes#/##/##/##/##/##/##/##/#True#/#True#/#False#/#True#/#False#/#False#/#True#/#3")
+                File.WriteAllText(Path.Combine(Cuentas, "communityuser.txt"), Perfil)
                 Dim sincronizar = Responder("perfil_sync", "Desconectar")
                 Formas.connectDB.Show()
                 Esperar(Function() Visible(Of CyveMex.organizador)() IsNot Nothing)
                 Assert.True(sincronizar.Respondido)
                 Assert.Equal("ana", CyveMex.FtpHelper.user(0))
                 Assert.True(Config.offline)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TresConexionesEnUnaEjecucionAbrenElOrganizadorCadaVez()
+        Ejecutar(
+            Sub()
+                ' Each connect reads the profile from the web host; an unclosed read holds one of the
+                ' host's two connections, and the third connect then waits out the timeout.
+                File.WriteAllBytes(Path.Combine(Nuevos, "a.jpg"), Imagen())
+                Comunidad()
+                Config.username = "ana"
+                File.WriteAllText(Path.Combine(Cuentas, "communityuser.txt"), Perfil)
+                For vez = 1 To 3
+                    Formas.connectDB.Show()
+                    Esperar(Function() Visible(Of CyveMex.organizador)() IsNot Nothing)
+                    Formas.organizador.Close()
+                Next
             End Sub)
     End Sub
 End Class

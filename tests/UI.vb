@@ -53,9 +53,6 @@ Module UI
     End Sub
 
     Sub New()
-        ' The program leaves its HTTP responses open and counts on a restart; one test run goes through
-        ' more of its requests to one host than the default limit of two connections lets through.
-        Net.ServicePointManager.DefaultConnectionLimit = 100
         Dim ui As New Thread(Sub()
                                  For Each trabajo In trabajos.GetConsumingEnumerable()
                                      trabajo()
