@@ -207,7 +207,7 @@ Public Class ajustes
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        updateCheck.RunWorkerAsync()
+        If Not updateCheck.IsBusy Then updateCheck.RunWorkerAsync()
     End Sub
 
     Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
@@ -382,30 +382,31 @@ Public Class ajustes
             Dim responseFromServer As String = readStream.ReadToEnd
             stream.Close()
             If responseFromServer.Contains("Page Not Found - error 404") = True Then
-                perfil_create.ShowDialog()
+                Invoke(Sub() perfil_create.ShowDialog())
                 My.Settings.Save()
-                Application.Restart()
+                Invoke(Sub() Application.Restart())
             Else
                 Dim aSplit() As String = Split(responseFromServer, "#/#")
                 If aSplit.Length > 16 Then
                     user = aSplit
                     If Not aSplit(0) Is "" And Not aSplit(16) Is "" Then
-                        perfil_sync.ShowDialog()
+                        Invoke(Sub() perfil_sync.ShowDialog())
                         My.Settings.Save()
-                        Application.Restart()
+                        Invoke(Sub() Application.Restart())
                     End If
                 End If
             End If
         Catch ex As Exception
             If ex.Message.Contains("404") = True Then
-                perfil_create.ShowDialog()
+                Invoke(Sub() perfil_create.ShowDialog())
                 If creation_cancelled = False Then
-                    perfil_sync.ShowDialog()
+                    Invoke(Sub() perfil_sync.ShowDialog())
                 End If
                 My.Settings.Save()
-                Application.Restart()
+                Invoke(Sub() Application.Restart())
             Else
                 MsgBox(ex.Message)
+                Invoke(Sub() Button18.Enabled = True)
             End If
         End Try
     End Sub

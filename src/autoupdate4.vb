@@ -36,8 +36,8 @@ Module autoupdate4
         If fileReader Is Nothing Then
             Exit Sub
         End If
-        version = fileReader.ReadToEnd 'Lo almacenamos en la variable version
-        If version > My.Application.Info.Version.ToString Then
+        version = fileReader.ReadToEnd.Trim 'Lo almacenamos en la variable version
+        If New System.Version(version) > My.Application.Info.Version Then
             If FtpHelper.SilentArg = True And My.Settings.ntf_update = False Then
 
             Else
@@ -63,13 +63,13 @@ Module autoupdate4
 
                     Dim Info2 = New ProcessStartInfo("cmd.exe", "/c timeout 4 /nobreak & del """ & My.Application.Info.DirectoryPath & "\GPM_OLD.exe""") With {.WindowStyle = ProcessWindowStyle.Hidden}
                     Process.Start(Info2)
-                    ProgressBar1.Value = 0
+                    updateForm.Invoke(Sub() ProgressBar1.Value = 0)
                     System.Threading.Thread.Sleep(1000)
-                    ProgressBar1.Value = 100
-                    Label1.Text = "Reiniciar"
-                    Label2.Text = "Reiniciando " & Application.ProductName & " ..."
+                    updateForm.Invoke(Sub() ProgressBar1.Value = 100)
+                    updateForm.Invoke(Sub() Label1.Text = "Reiniciar")
+                    updateForm.Invoke(Sub() Label2.Text = "Reiniciando " & Application.ProductName & " ...")
                     System.Threading.Thread.Sleep(2000)
-                    Process.Start(NombreDelEjecutable)
+                    Process.Start(My.Application.Info.DirectoryPath + "/" + NombreDelEjecutable)
                     End
                 End If
             End If
@@ -115,6 +115,7 @@ Module autoupdate4
         Next
 
 
+        System.Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         downloader.DownloadFileAsync(New Uri("http://updates.example/GPM/GPM.exe"), My.Application.Info.DirectoryPath + "/" + NombreDelEjecutable)
         updateForm.ShowDialog()
     End Sub
@@ -125,9 +126,12 @@ Module autoupdate4
         If ProgressBar1.Value = ProgressBar1.Maximum Then
             Label1.Text = "Instalando " & Application.ProductName
             Label2.Text = "Instalando actualización v" & version & " para " & Application.ProductName & " ..."
-
-            leaving = True
         End If
+    End Sub
+
+    Sub Downloader_DownloadFileCompleted(sender As Object, e As ComponentModel.AsyncCompletedEventArgs) Handles downloader.DownloadFileCompleted
+        If e.Error IsNot Nothing Then My.Computer.FileSystem.MoveFile(My.Application.Info.DirectoryPath & "\GPM_OLD.exe", Application.ExecutablePath, True)
+        leaving = True
     End Sub
 
 

@@ -65,8 +65,9 @@ Public Class connectDB
     End Sub
 
     Private Sub connectDB_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' The worker thread writes Label1, Timer1 and the picture boxes directly; this stops
-        ' Windows Forms from throwing on those calls.
+        ' The worker thread hands its changes to Label1, Timer1 and the picture boxes to this
+        ' form's thread through Invoke, and drops them if the form is gone; it shows its dialogs
+        ' itself.
         CheckForIllegalCrossThreadCalls = False
 
         Dim SQLWorker As New System.Threading.Thread(AddressOf tuputamadre)
@@ -85,7 +86,11 @@ Public Class connectDB
         Dim intentar_reconectar As Integer = 0
         Do
 
-            Timer1.Enabled = True
+            Try
+                Invoke(Sub() Timer1.Enabled = True)
+            Catch ex As Exception
+
+            End Try
             Dim connection_error As Exception = Nothing
 #Region "Conectar al FTP"
 
@@ -111,7 +116,7 @@ Public Class connectDB
                     ' text.
                     If information_found_in_server.Contains("Page Not Found - error 404") Then
 
-                        perfil_create.ShowDialog()
+                        If Not My.Settings.no_ask_account = True Then perfil_create.ShowDialog()
                     Else
 
                         ' Fields are separated by "#/#". Index 16 is read below, so a profile with
@@ -154,9 +159,7 @@ Public Class connectDB
 
                     Dim items_vagos_list As New List(Of String)
                     For Each item_vago In lista
-                        ' The match is by substring and case-sensitive, so "x.JPG" counts as not
-                        ' an image and "x.jpg.txt" counts as one.
-                        If Not item_vago.Contains(".jpeg") And Not item_vago.Contains(".jpg") And Not item_vago.Contains(".png") And Not item_vago.Contains(".gif") Then
+                        If Not {".jpeg", ".jpg", ".png", ".gif"}.Contains(Path.GetExtension(item_vago).ToLower) Then
                             items_vagos_list.Add(item_vago)
                         End If
                     Next
@@ -196,39 +199,51 @@ Public Class connectDB
                     If intentar_reconectar = 3 Then
 
 
-                        Timer1.Enabled = False
-                        PictureBox1.Visible = False
-                        PictureBox2.Visible = True
-                        Me.ControlBox = True
+                        Try
+                            Invoke(Sub()
+                                       Timer1.Enabled = False
+                                       PictureBox1.Visible = False
+                                       PictureBox2.Visible = True
+                                       Me.ControlBox = True
 
-                        Label1.Text = "Error al conectar a base de datos" & vbNewLine & "No se puede iniciar sesión"
+                                       Label1.Text = "Error al conectar a base de datos" & vbNewLine & "No se puede iniciar sesión"
 
-                        ' This keeps salir from opening the organizer; the form stays open with
-                        ' its close box.
-                        unsafe = True
+                                       ' This keeps salir from opening the organizer; the form stays open with
+                                       ' its close box.
+                                       unsafe = True
 
-                        PictureBox2.Refresh()
+                                       PictureBox2.Refresh()
+                                   End Sub)
+                        Catch ex As Exception
+
+                        End Try
 
                         Exit Do
                     End If
                 End If
 #End Region
 
-            ElseIf connection_error.Message.Contains("Passive") Then
-                ' A passive-mode error only switches mode and loops again. It never counts toward
-                ' intentar_reconectar, so it can repeat without limit.
+            ElseIf connection_error.Message.Contains("Passive") And Not FtpHelper.UsePassive Then
+                ' A passive-mode error switches to passive mode and loops again, once; a second one
+                ' stops like any other error.
                 FtpHelper.UsePassive = True
             Else
 
                 ' Any other probe error stops at once with no retry.
-                Timer1.Enabled = False
-                PictureBox1.Visible = False
-                PictureBox2.Visible = True
-                Me.ControlBox = True
+                Try
+                    Invoke(Sub()
+                               Timer1.Enabled = False
+                               PictureBox1.Visible = False
+                               PictureBox2.Visible = True
+                               Me.ControlBox = True
 
-                Label1.Text = "Error al conectar a base de datos" & vbNewLine & connection_error.Message
+                               Label1.Text = "Error al conectar a base de datos" & vbNewLine & connection_error.Message
 
-                unsafe = True
+                               unsafe = True
+                           End Sub)
+                Catch ex As Exception
+
+                End Try
 
                 Exit Do
             End If

@@ -4,7 +4,7 @@ Imports System.Net
 
 Public Class perfil_new
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        If TextBox1.Text IsNot "" Then
+        If TextBox1.Text <> "" Then
             TextBox1.Visible = False
             Button1.Visible = False
             ProgressBar1.Visible = True
@@ -19,25 +19,25 @@ Estado: Componiendo perfíl local ..."
 
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Dim file_content As String = TextBox1.Text.ToString + "#/#" + My.Settings.btn_sel1.ToString + "#/#" + My.Settings.btn_sel2.ToString + "#/#" + My.Settings.btn_sel3.ToString + "#/#" + My.Settings.btn_sel4.ToString + "#/#" + My.Settings.btn_sel5.ToString + "#/#" + My.Settings.btn_sel6.ToString + "#/#" + My.Settings.btn_sel7.ToString + "#/#" + My.Settings.btn_sel8.ToString + "#/#" + My.Settings.ntf_enable.ToString + "#/#" + My.Settings.ntf_content.ToString + "#/#" + My.Settings.ntf_minimize.ToString + "#/#" + My.Settings.ntf_update.ToString + "#/#" + My.Settings.pgrm_srv.ToString + "#/#" + My.Settings.debug_mode.ToString + "#/#" + My.Settings.autoupdate.ToString + "#/#" + My.Settings.stat_ordenada.ToString
-        ProgressBar1.Value = 25
-        Label2.Text = "Subiendo perfíl local a la nube..."
-        Dim b() As Byte = System.Text.Encoding.ASCII.GetBytes(file_content)
-        With CType(WebRequest.Create("ftp://files.000webhost.com/public_html/GPM/accounts/" + My.Settings.ftp_usr + ".txt"), FtpWebRequest)
-            .Credentials = New Net.NetworkCredential("<FTP_USER>", "<FTP_PASSWORD>")
-            .Method = "APPE"
-            .ContentLength = b.Length
-            Using requestStream As Stream = .GetRequestStream()
-                requestStream.Write(b, 0, b.Length)
-            End Using
-            .GetResponse().Close()
-        End With
-        ProgressBar1.Value = 50
-        Label2.Text = "Esperando a que el servidor procese la solicitud..."
-        System.Threading.Thread.Sleep(3000)
-        Label2.Text = "Comprobando que el perfíl online esta disponible..."
-        ProgressBar1.Value = 75
+        Invoke(Sub() ProgressBar1.Value = 25)
+        Invoke(Sub() Label2.Text = "Subiendo perfíl local a la nube...")
+        Dim b() As Byte = System.Text.Encoding.UTF8.GetBytes(file_content)
         Dim stream As Stream = Nothing
         Try
+            With CType(WebRequest.Create("ftp://files.000webhost.com/public_html/GPM/accounts/" + My.Settings.ftp_usr + ".txt"), FtpWebRequest)
+                .Credentials = New Net.NetworkCredential("<FTP_USER>", "<FTP_PASSWORD>")
+                .Method = WebRequestMethods.Ftp.UploadFile
+                .ContentLength = b.Length
+                Using requestStream As Stream = .GetRequestStream()
+                    requestStream.Write(b, 0, b.Length)
+                End Using
+                .GetResponse().Close()
+            End With
+            Invoke(Sub() ProgressBar1.Value = 50)
+            Invoke(Sub() Label2.Text = "Esperando a que el servidor procese la solicitud...")
+            System.Threading.Thread.Sleep(3000)
+            Invoke(Sub() Label2.Text = "Comprobando que el perfíl online esta disponible...")
+            Invoke(Sub() ProgressBar1.Value = 75)
             Dim request As WebRequest = WebRequest.Create("http://profiles.example/GPM/accounts/" + My.Settings.ftp_usr + ".txt")
             Dim response As WebResponse = request.GetResponse()
             stream = response.GetResponseStream()
@@ -52,16 +52,16 @@ Es posible que todavia se este creando el perfíl, espere unos segundos y pulse 
 
 Pulsa OK para salir al menú.", MsgBoxStyle.Critical, "Error catastrofico")
                 FtpHelper.creation_cancelled = False
-                Me.Close()
+                Invoke(Sub() Me.Close())
             ElseIf data = file_content Then
-                Label2.Text = "Comprobación correcta, cuenta creada correctamente.
+                Invoke(Sub() Label2.Text = "Comprobación correcta, cuenta creada correctamente.
 
-Pulse OK para finalizar."
-                ProgressBar1.Value = 100
+Pulse OK para finalizar.")
+                Invoke(Sub() ProgressBar1.Value = 100)
                 My.Settings.username = TextBox1.Text
                 MsgBox("Su cuenta se a creado correctamente." + vbNewLine + "Bienvenido a CyveMex Online, " + TextBox1.Text, MsgBoxStyle.Information, "CyveMex Online")
                 FtpHelper.creation_cancelled = False
-                Me.Close()
+                Invoke(Sub() Me.Close())
             Else
                 MsgBox("A ocurrido un error fatal:
 
@@ -70,7 +70,7 @@ Por favor, contacte con un administrador del programa.
 
 Pulsa OK para salir al menú.", MsgBoxStyle.Critical, "Error catastrofico")
                 FtpHelper.creation_cancelled = False
-                Me.Close()
+                Invoke(Sub() Me.Close())
             End If
         Catch ex As Exception
             If ex.Message.Contains("404") Then
@@ -81,7 +81,7 @@ Es posible que todavia se este creando el perfíl, espere unos segundos y pulse 
 
 Pulsa OK para salir al menú.", MsgBoxStyle.Critical, "Error catastrofico")
                 FtpHelper.creation_cancelled = False
-                Me.Close()
+                Invoke(Sub() Me.Close())
             Else
                 MsgBox("A ocurrido un error fatal:
 
@@ -91,7 +91,7 @@ Si esto vuelve a ocurrir, intente reiniciar su dispositivo o router.
 
 Pulsa OK para salir al menú.", MsgBoxStyle.Critical, "Error catastrofico")
                 FtpHelper.creation_cancelled = False
-                Me.Close()
+                Invoke(Sub() Me.Close())
             End If
         End Try
     End Sub

@@ -22,7 +22,7 @@ Public Class perfil_upload
                     Case 2
                         Label2.Text = "Subiendo perfíl local a la nube..."
                         ProgressBar1.Value = 50
-                        Dim b() As Byte = System.Text.Encoding.ASCII.GetBytes(String.Join("#/#", New Object() {My.Settings.username, My.Settings.btn_sel1, My.Settings.btn_sel2, My.Settings.btn_sel3, My.Settings.btn_sel4, My.Settings.btn_sel5, My.Settings.btn_sel6, My.Settings.btn_sel7, My.Settings.btn_sel8, My.Settings.ntf_enable, My.Settings.ntf_content, My.Settings.ntf_minimize, My.Settings.ntf_update, My.Settings.pgrm_srv, My.Settings.debug_mode, My.Settings.autoupdate, My.Settings.stat_ordenada}))
+                        Dim b() As Byte = System.Text.Encoding.UTF8.GetBytes(String.Join("#/#", New Object() {My.Settings.username, My.Settings.btn_sel1, My.Settings.btn_sel2, My.Settings.btn_sel3, My.Settings.btn_sel4, My.Settings.btn_sel5, My.Settings.btn_sel6, My.Settings.btn_sel7, My.Settings.btn_sel8, My.Settings.ntf_enable, My.Settings.ntf_content, My.Settings.ntf_minimize, My.Settings.ntf_update, My.Settings.pgrm_srv, My.Settings.debug_mode, My.Settings.autoupdate, My.Settings.stat_ordenada}))
                         .Method = WebRequestMethods.Ftp.UploadFile
                         .ContentLength = b.Length
                         Using requestStream As Stream = .GetRequestStream()

@@ -34,8 +34,11 @@ Public Class ActualizacionTests
                 Pulsar(formulario.Button2)
                 Esperar(Function() Not formulario.updateCheck.IsBusy)
                 Assert.Contains("nuevos datos de actualización v9.9.9.9", oferta.Mensaje)
-                Version(GetType(CyveMex.ajustes).Assembly.GetName().Version.ToString)
+                ' The same version, as a text file ends it.
+                Version(GetType(CyveMex.ajustes).Assembly.GetName().Version.ToString & vbLf)
                 Dim ninguna = Responder("Actualizador", "OK")
+                Pulsar(formulario.Button2)
+                ' A second press while the check runs.
                 Pulsar(formulario.Button2)
                 Esperar(Function() Not formulario.updateCheck.IsBusy)
                 Assert.Equal("No hay nuevas actualizaciones.", ninguna.Mensaje)

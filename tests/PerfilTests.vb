@@ -13,6 +13,15 @@ Public Class PerfilTests
         Return formulario
     End Function
 
+    ' perfil_new open, with the name typed in.
+    Private Shared Function PerfilNuevo(nombre As String) As CyveMex.perfil_new
+        Config.ftp_usr = "communityuser"
+        Dim formulario = Formas.perfil_new
+        formulario.Show()
+        formulario.TextBox1.Text = nombre
+        Return formulario
+    End Function
+
     <Fact>
     Public Sub IniciarSesionSinPerfilLoCreaYLoSincroniza()
         Ejecutar(
@@ -38,11 +47,12 @@ Public Class PerfilTests
                 File.WriteAllText(Cuenta, "ana#/#Retratos#/#Mar#/##/##/##/##/##/##/#False#/#False#/#False#/#False#/#False#/#False#/#False#/#12")
                 CyveMex.FtpHelper.login_enabled = True
                 Dim formulario = Ajustes()
-                Responder("perfil_sync", "Sincronizar")
+                Dim sincronizar = Responder("perfil_sync", "Sincronizar")
                 ' Then Application.Restart, which can't restart the test runner and says so.
                 Responder("CyveMex", "OK")
                 Pulsar(formulario.Button18)
                 Esperar(Function() Not formulario.BackgroundWorker1.IsBusy)
+                Assert.Same(Formas.perfil_sync, sincronizar.Forma)
                 Assert.Equal(12, Config.stat_ordenada)
                 Assert.Equal("ana", Config.username)
                 Assert.Equal("Retratos", Config.btn_sel1)
@@ -70,9 +80,9 @@ Public Class PerfilTests
         Ejecutar(
             Sub()
                 File.WriteAllText(Cuenta, "perfil anterior")
-                Config.username = "ana"
+                Config.username = "Íñigo"
                 Pulsar(Ajustes().Button13)
-                Assert.Equal("ana#/#Paisajes#/##/##/##/##/##/##/##/#True#/#True#/#False#/#True#/#False#/#False#/#False#/#7", File.ReadAllText(Cuenta))
+                Assert.Equal("Íñigo#/#Paisajes#/##/##/##/##/##/##/##/#True#/#True#/#False#/#True#/#False#/#False#/#False#/#7", File.ReadAllText(Cuenta))
                 Assert.NotNull(Visible(Of CyveMex.MainMenu)())
             End Sub)
     End Sub
@@ -115,18 +125,46 @@ Public Class PerfilTests
     End Sub
 
     <Fact>
-    Public Sub UnPerfilLeidoQueNoCoincideNoIniciaSesion()
+    Public Sub CrearPerfilReemplazaElAnteriorYGuardaLasTildes()
         Ejecutar(
             Sub()
                 File.WriteAllText(Cuenta, "perfil anterior")
-                Config.ftp_usr = "communityuser"
-                Dim nuevo = Formas.perfil_new
-                nuevo.Show()
-                nuevo.TextBox1.Text = "ana"
+                Dim nuevo = PerfilNuevo("Íñigo")
+                Dim bienvenida = Responder("CyveMex Online", "OK")
+                Pulsar(nuevo.Button1)
+                Esperar(Function() Not nuevo.Visible)
+                Assert.Contains("Bienvenido a CyveMex Online, Íñigo", bienvenida.Mensaje)
+                Assert.Equal("Íñigo#/##/##/##/##/##/##/##/##/#True#/#True#/#False#/#True#/#False#/#False#/#False#/#0", File.ReadAllText(Cuenta))
+                Assert.Equal("Íñigo", Config.username)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UnPerfilLeidoQueNoCoincideNoIniciaSesion()
+        Ejecutar(
+            Sub()
+                Dim nuevo = PerfilNuevo("ana")
+                Dim fallo = Responder("Error catastrofico", "OK")
+                Pulsar(nuevo.Button1)
+                ' Another copy of the program writes its profile while this one waits for the server.
+                Esperar(Function() nuevo.ProgressBar1.Value >= 50)
+                File.WriteAllText(Cuenta, "perfil de otro equipo")
+                Esperar(Function() Not nuevo.Visible)
+                Assert.Contains("no concuerda", fallo.Mensaje)
+                Assert.Equal("", Config.username)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UnaSubidaRechazadaSeMuestraYCierraElFormulario()
+        Ejecutar(
+            Sub()
+                Directory.Delete(Cuentas)
+                Dim nuevo = PerfilNuevo("ana")
                 Dim fallo = Responder("Error catastrofico", "OK")
                 Pulsar(nuevo.Button1)
                 Esperar(Function() Not nuevo.Visible)
-                Assert.Contains("no concuerda", fallo.Mensaje)
+                Assert.Contains("No se a podido conectar al servidor", fallo.Mensaje)
                 Assert.Equal("", Config.username)
             End Sub)
     End Sub

@@ -68,6 +68,10 @@ Module UI
             atendidas.Clear()
         End SyncLock
         CerrarTodo()
+        ' A dialog closed after ShowDialog is hidden, not disposed, and its default instance would come back.
+        Formas.perfil_create = Nothing
+        Formas.perfil_new = Nothing
+        Formas.perfil_sync = Nothing
         ' Every setting back to the value a first start gives it (ApplicationSettingsBase.Reset under
         ' Mono keeps what user.config holds when it is the first thing a process does with them).
         For Each propiedad As Configuration.SettingsProperty In Config.Properties
@@ -133,6 +137,7 @@ Module UI
     Class Dialogo
         Public Mensaje As String
         Public Respondido As Boolean
+        Public Forma As Form
     End Class
 
     ' Answers the next window named or titled `nombre`, on the thread that shows it: types `texto` into
@@ -165,6 +170,7 @@ Module UI
         d.Mensaje = If(campo IsNot Nothing, CStr(campo.GetValue(f)), String.Join(vbLf, controles.OfType(Of Label)().Select(Function(l) l.Text)))
         If texto IsNot Nothing Then controles.OfType(Of TextBox)().First().Text = texto
         d.Respondido = True
+        d.Forma = f
         If boton = "" Then
             f.Close()
         Else
