@@ -70,8 +70,8 @@ Public Class connectDB
         ' itself.
         CheckForIllegalCrossThreadCalls = False
 
-        Dim SQLWorker As New System.Threading.Thread(AddressOf tuputamadre)
-        SQLWorker.Start()
+        Dim hilo_conexion As New System.Threading.Thread(AddressOf conectar)
+        hilo_conexion.Start()
     End Sub
 
     Public Sub salir()
@@ -82,7 +82,7 @@ Public Class connectDB
         End If
     End Sub
 
-    Sub tuputamadre()
+    Sub conectar()
         Dim intentar_reconectar As Integer = 0
         Do
 
@@ -103,14 +103,14 @@ Public Class connectDB
 
                 mode = 1
                 FtpHelper.login_enabled = True
-                Dim instancia_server As Stream = Nothing
+                Dim respuesta_server As Stream = Nothing
 
                 '__________________Obtenemos los datos de la cuenta__________________________
                 Try
 
-                    instancia_server = WebRequest.Create("http://accounts.example/GPM/accounts/" & My.Settings.ftp_usr & ".txt").GetResponse.GetResponseStream
-                    Dim information_found_in_server As String = New StreamReader(instancia_server).ReadToEnd
-                    instancia_server.Close()
+                    respuesta_server = WebRequest.Create("http://accounts.example/GPM/accounts/" & My.Settings.ftp_usr & ".txt").GetResponse.GetResponseStream
+                    Dim information_found_in_server As String = New StreamReader(respuesta_server).ReadToEnd
+                    respuesta_server.Close()
 
                     ' A missing profile can come back as a normal page, so it is detected by its
                     ' text.
@@ -157,19 +157,19 @@ Public Class connectDB
                 If connection_error Is Nothing Then
 #Region "Conexión establecida"
 
-                    Dim items_vagos_list As New List(Of String)
-                    For Each item_vago In lista
-                        If Not {".jpeg", ".jpg", ".png", ".gif"}.Contains(Path.GetExtension(item_vago).ToLower) Then
-                            items_vagos_list.Add(item_vago)
+                    Dim items_incompatibles As New List(Of String)
+                    For Each elemento In lista
+                        If Not {".jpeg", ".jpg", ".png", ".gif"}.Contains(Path.GetExtension(elemento).ToLower) Then
+                            items_incompatibles.Add(elemento)
                         End If
                     Next
 
-                    If items_vagos_list.Count > 0 Then
-                        MsgBox("Atención." & vbNewLine & "Se han encontrado " & items_vagos_list.Count.ToString & " elemento/s que no son imagenes." & vbNewLine & "Estos elementos seran saltados puesto que no son compatibles." & vbNewLine & vbNewLine & "Contacta con un administrador para eliminar este mensaje.", vbExclamation, "Elementos incompatibles encontrados")
+                    If items_incompatibles.Count > 0 Then
+                        MsgBox("Atención." & vbNewLine & "Se han encontrado " & items_incompatibles.Count.ToString & " elemento/s que no son imagenes." & vbNewLine & "Estos elementos seran saltados puesto que no son compatibles." & vbNewLine & vbNewLine & "Contacta con un administrador para eliminar este mensaje.", vbExclamation, "Elementos incompatibles encontrados")
                         ' Removal happens after the first loop, because removing from lista while
                         ' iterating it would throw.
-                        For Each item_vago In items_vagos_list
-                            lista.Remove(item_vago)
+                        For Each elemento In items_incompatibles
+                            lista.Remove(elemento)
                         Next
                     End If
 
