@@ -17,6 +17,6 @@ Public Class MainMenu
     End Sub
 
     Private Sub updateCheck_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles updateCheck.DoWork
-        autoupdate4.comprobarUpdate()
+        autoupdate.comprobarUpdate()
     End Sub
 End Class

@@ -335,7 +335,7 @@ Public Class ajustes
     End Sub
 
     Private Sub updateCheck_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles updateCheck.DoWork
-        autoupdate4.comprobarUpdate(True)
+        autoupdate.comprobarUpdate(True)
     End Sub
     'ACTIVADOR Modo desarrollador (IP del servidor)
     Private Sub Label15_Click(sender As Object, e As EventArgs) Handles Label15.Click

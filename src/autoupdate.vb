@@ -1,6 +1,6 @@
 Imports System.Net
 
-Module autoupdate4
+Module autoupdate
 
     Public WithEvents downloader As New WebClient
     Dim version As String
@@ -61,8 +61,7 @@ Module autoupdate4
 
                     Loop While leaving = False
 
-                    Dim Info2 = New ProcessStartInfo("cmd.exe", "/c timeout 4 /nobreak & del """ & My.Application.Info.DirectoryPath & "\GPM_OLD.exe""") With {.WindowStyle = ProcessWindowStyle.Hidden}
-                    Process.Start(Info2)
+                    Process.Start(New ProcessStartInfo("cmd.exe", "/c timeout 4 /nobreak & del """ & My.Application.Info.DirectoryPath & "\GPM_OLD.exe""") With {.WindowStyle = ProcessWindowStyle.Hidden})
                     updateForm.Invoke(Sub() ProgressBar1.Value = 0)
                     System.Threading.Thread.Sleep(1000)
                     updateForm.Invoke(Sub() ProgressBar1.Value = 100)
