@@ -18,7 +18,7 @@ Estado: Componiendo perfíl local ..."
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        Dim file_content As String = TextBox1.Text.ToString + "#/#" + My.Settings.btn_sel1.ToString + "#/#" + My.Settings.btn_sel2.ToString + "#/#" + My.Settings.btn_sel3.ToString + "#/#" + My.Settings.btn_sel4.ToString + "#/#" + My.Settings.btn_sel5.ToString + "#/#" + My.Settings.btn_sel6.ToString + "#/#" + My.Settings.btn_sel7.ToString + "#/#" + My.Settings.btn_sel8.ToString + "#/#" + My.Settings.ntf_enable.ToString + "#/#" + My.Settings.ntf_content.ToString + "#/#" + My.Settings.ntf_minimize.ToString + "#/#" + My.Settings.ntf_update.ToString + "#/#" + My.Settings.pgrm_srv.ToString + "#/#" + My.Settings.debug_mode.ToString + "#/#" + My.Settings.autoupdate.ToString + "#/#" + My.Settings.stat_ordenada.ToString
+        Dim file_content As String = TextBox1.Text + "#/#" + My.Settings.btn_sel1 + "#/#" + My.Settings.btn_sel2 + "#/#" + My.Settings.btn_sel3 + "#/#" + My.Settings.btn_sel4 + "#/#" + My.Settings.btn_sel5 + "#/#" + My.Settings.btn_sel6 + "#/#" + My.Settings.btn_sel7 + "#/#" + My.Settings.btn_sel8 + "#/#" + My.Settings.ntf_enable.ToString + "#/#" + My.Settings.ntf_content.ToString + "#/#" + My.Settings.ntf_minimize.ToString + "#/#" + My.Settings.ntf_update.ToString + "#/#" + My.Settings.pgrm_srv.ToString + "#/#" + My.Settings.debug_mode.ToString + "#/#" + My.Settings.autoupdate.ToString + "#/#" + My.Settings.stat_ordenada.ToString
         Invoke(Sub() ProgressBar1.Value = 25)
         Invoke(Sub() Label2.Text = "Subiendo perfíl local a la nube...")
         Dim b() As Byte = System.Text.Encoding.UTF8.GetBytes(file_content)
