@@ -172,8 +172,7 @@ Public Class ajustes
             Try
                 System.IO.File.Delete(Environment.GetFolderPath(Environment.SpecialFolder.Startup) + "/cyvemex.lnk")
                 Dim aSplit() As String = Split(Application.ExecutablePath, "/")
-                Dim l As Integer = aSplit.Count - 1
-                CreateShortCut(aSplit(l), Environment.GetFolderPath(Environment.SpecialFolder.Startup), "cyvemex")
+                CreateShortCut(aSplit(aSplit.Count - 1), Environment.GetFolderPath(Environment.SpecialFolder.Startup), "cyvemex")
             Catch ex As Exception
 
             End Try
@@ -374,8 +373,8 @@ Public Class ajustes
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Dim stream As IO.Stream = Nothing
         Try
-            Dim requestVa As WebRequest = WebRequest.Create("http://nmb.example/GPM/accounts/" + My.Settings.ftp_usr + ".txt")
-            stream = requestVa.GetResponse().GetResponseStream()
+            Dim request As WebRequest = WebRequest.Create("http://nmb.example/GPM/accounts/" + My.Settings.ftp_usr + ".txt")
+            stream = request.GetResponse().GetResponseStream()
             ' Open the stream using a StreamReader for easy access.
             Dim readStream As IO.StreamReader = New IO.StreamReader(stream)
             ' Read the content.

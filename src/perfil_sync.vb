@@ -9,8 +9,8 @@ Public Class perfil_sync
         ProgressBar1.Visible = True
         ProgressBar1.Enabled = True
         Try
-            Dim sync_ftp = WebRequest.Create("http://profiles.example/GPM/accounts/" + My.Settings.ftp_usr + ".txt")
-            Dim sync_download As Stream = sync_ftp.GetResponse().GetResponseStream()
+            Dim sync_request = WebRequest.Create("http://profiles.example/GPM/accounts/" + My.Settings.ftp_usr + ".txt")
+            Dim sync_download As Stream = sync_request.GetResponse().GetResponseStream()
             Dim sync_file_str As New StreamReader(sync_download)
             Dim sync_data = Split(sync_file_str.ReadToEnd, "#/#")
             sync_download.Close()
